@@ -5,8 +5,8 @@ Public Class Form3
     Dim A, B As Long
 
     'verbindungsobjekte deklarieren
-    Dim con As New OleDbConnection
-    Dim cmd As New OleDbCommand
+    Dim con As OleDbConnection
+    Dim cmd As OleDbCommand
     Dim reader As OleDbDataReader
 
     ''' <summary>

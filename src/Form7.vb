@@ -167,7 +167,7 @@ Public Class Form7
                 Form8.TextBox1.Text = Form8.TextBox1.Text & "Die Patientin hat häufig symptomatische Hypoglykämien. "
             End If
         End If
-        If Form6.CheckBox12.Checked = True Then
+        If Form6.CheckBox2.Checked = True Then
             Form8.TextBox1.Text = Form8.TextBox1.Text & "Es traten schwere nächtliche Hypoglykämien auf. "
         End If
 
