@@ -148,7 +148,7 @@ Public Class Form7
             Case "CT"
                 Form8.TextBox1.Text = Form8.TextBox1.Text + "konventionelle Insulintherapie (CT) mit mehreren dosisadaptierten Insulininjektionen "
             Case Else
-                Form8.TextBox1.Text = Form8.TextBox1.Text + Form5.ComboBox10.Text + ". "
+                Form8.TextBox1.Text = Form8.TextBox1.Text + Form5.ComboBox10.Text + " "
         End Select
         Form8.TextBox1.Text = Form8.TextBox1.Text & "täglich keine stabile normoglykämische Blutzuckereinstellung erreicht wird. " & vbNewLine & vbNewLine
 

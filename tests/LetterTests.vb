@@ -83,7 +83,7 @@ Public Class LetterTests
             Assert.Contains("bei der oben genannten Patientin ist seit ", letter)
             Assert.Contains(" mit einer Pumpe mit Sensor. Die Patientin studiert. " & NL, letter)
             Assert.Contains("Bei der Patientin besteht die Indikation", letter)
-            Assert.Contains("da trotz Pumpe mit Sensor. täglich keine", letter)
+            Assert.Contains("da trotz Pumpe mit Sensor täglich keine", letter)
             Assert.Contains("Die Patientin hat häufige schwere Hypoglykämien mit Fremdhilfe. ", letter)
             Assert.DoesNotContain("Patient ", letter)
             Assert.DoesNotContain("Basal-Insulin", letter)
